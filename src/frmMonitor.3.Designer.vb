@@ -1,0 +1,4 @@
+Partial Class frmMonitor
+    Inherits System.Windows.Forms.Form
+
+End Class
