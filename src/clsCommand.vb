@@ -68,6 +68,7 @@ Public Class clsCommand
                 SendSettingCommand = True
             Else
                 m_Message = "セットに失敗しました"
+                SendSettingCommand = False
             End If
         End If
     End Function
