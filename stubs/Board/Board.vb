@@ -25,7 +25,7 @@ Module Board
         port.Open()
         Dim last As Integer = 0
         Do
-            Thread.Sleep(10)
+            Thread.Sleep(3)
             Dim size As Integer = port.BytesToRead
             If size > 0 AndAlso size = last Then
                 Dim request(size - 1) As Byte
