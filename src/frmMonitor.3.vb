@@ -461,6 +461,9 @@ Partial Public Class frmMonitor
     ''' retried on the next tick.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' A refresh takes longer than the interval and lets messages run while it waits, so the
+        ' timer is held until it ends; otherwise a nested tick closes the port under it.
+        Timer1.Enabled = False
         Try
             ' The status text is cleared on every tick, so an error message stays visible only
             ' until the next tick that succeeds.
@@ -475,6 +478,7 @@ Partial Public Class frmMonitor
         Catch ex As Exception
             lblStatus.Text = ex.Message
         End Try
+        Timer1.Enabled = True
     End Sub
 
     ''' <summary>

@@ -55,6 +55,19 @@ Friend Module Ui
         setting.SetValue(Global.LedTconFirmUp.clsSetting.Key.CommPort, port)
     End Sub
 
+    ''' <summary>
+    ''' Lets the form's timers run until done() holds, at most seconds long.
+    ''' </summary>
+    Public Function Pump(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 20) As Boolean
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        Do Until done()
+            If watch.Elapsed.TotalSeconds > seconds Then Return False
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+        Return True
+    End Function
+
     Public Function TempFile(ByVal name As String) As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ledtcon-tests")
         IO.Directory.CreateDirectory(dir)
