@@ -200,6 +200,56 @@ Public Class clsTempData
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Reads back what WriteLogFile and AppendLogFile wrote: the header, then one grid per SEQ
+    ''' block, with SHRT, OPEN and NO as the sentinels.
+    ''' </summary>
+    Sub ReadLogFile(ByVal pathName As String)
+        Dim lines() As String = IO.File.ReadAllLines(pathName, System.Text.Encoding.Default)
+        Dim i As Integer = 0
+        Do While i < lines.Length
+            Dim pos As Integer = lines(i).IndexOf(": ")
+            If pos > 0 Then
+                Dim value As String = lines(i).Substring(pos + 2)
+                Select Case lines(i).Substring(0, pos)
+                    Case "SUBM VER"
+                        m_SubMVersion = value
+                    Case "FPGA VER"
+                        m_FpgaVersion = value
+                    Case "SIZE"
+                        m_ColSize = CInt(value.Split("x"c)(0))
+                        m_RowSize = CInt(value.Split("x"c)(1))
+                    Case "SEQ"
+                        Dim data As New clsMeasureData(m_ColSize, m_RowSize)
+                        data.DateTime = CDate(LogValue(lines(i + 1)))
+                        data.Average = CDbl(LogValue(lines(i + 2)))
+                        data.Max = CDbl(LogValue(lines(i + 3)))
+                        data.Min = CDbl(LogValue(lines(i + 4)))
+                        data.Dif = CDbl(LogValue(lines(i + 5)))
+                        i += 6
+                        For row As Integer = 0 To m_RowSize - 1
+                            Dim cells() As String = lines(i + row).Split(","c)
+                            For col As Integer = 0 To m_ColSize - 1
+                                Select Case cells(col).Trim()
+                                    Case "SHRT" : data(col, row) = SHORT_ERROR
+                                    Case "OPEN" : data(col, row) = OPEN_ERROR
+                                    Case "NO" : data(col, row) = NO_DATA
+                                    Case Else : data(col, row) = CDbl(cells(col))
+                                End Select
+                            Next
+                        Next
+                        i += m_RowSize - 1
+                        AddMeasureData(data)
+                End Select
+            End If
+            i += 1
+        Loop
+    End Sub
+
+    Private Function LogValue(ByVal line As String) As String
+        Return line.Substring(line.IndexOf(": ") + 2)
+    End Function
+
     Sub AppendLogFile(ByVal pathName As String)
         Dim strData As String
         Try

@@ -32,6 +32,8 @@ Partial Class frmMenu
         Me.btnLedCtrl = New System.Windows.Forms.Button
         Me.btnLedUnit = New System.Windows.Forms.Button
         Me.btnMonitor = New System.Windows.Forms.Button
+        Me.btnTemperature = New System.Windows.Forms.Button
+        Me.btnTemperatureView = New System.Windows.Forms.Button
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.dlgOpen = New System.Windows.Forms.OpenFileDialog
         Me.SuspendLayout()
@@ -153,15 +155,33 @@ Partial Class frmMenu
         Me.btnMonitor.Text = "モニタ"
         Me.btnMonitor.UseVisualStyleBackColor = True
         '
+        'btnTemperature
+        '
+        Me.btnTemperature.Location = New System.Drawing.Point(142, 204)
+        Me.btnTemperature.Name = "btnTemperature"
+        Me.btnTemperature.Size = New System.Drawing.Size(120, 26)
+        Me.btnTemperature.TabIndex = 13
+        Me.btnTemperature.Text = "温度測定"
+        Me.btnTemperature.UseVisualStyleBackColor = True
+        '
+        'btnTemperatureView
+        '
+        Me.btnTemperatureView.Location = New System.Drawing.Point(12, 236)
+        Me.btnTemperatureView.Name = "btnTemperatureView"
+        Me.btnTemperatureView.Size = New System.Drawing.Size(120, 26)
+        Me.btnTemperatureView.TabIndex = 14
+        Me.btnTemperatureView.Text = "温度ログ"
+        Me.btnTemperatureView.UseVisualStyleBackColor = True
+        '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(12, 236)
+        Me.TextBox1.Location = New System.Drawing.Point(12, 268)
         Me.TextBox1.Multiline = True
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(250, 150)
-        Me.TextBox1.TabIndex = 13
+        Me.TextBox1.TabIndex = 15
         '
         'dlgOpen
         '
@@ -171,7 +191,7 @@ Partial Class frmMenu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(274, 398)
+        Me.ClientSize = New System.Drawing.Size(274, 430)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.btnFirmUpdate)
         Me.Controls.Add(Me.btnTerminal)
@@ -186,6 +206,8 @@ Partial Class frmMenu
         Me.Controls.Add(Me.btnLedCtrl)
         Me.Controls.Add(Me.btnLedUnit)
         Me.Controls.Add(Me.btnMonitor)
+        Me.Controls.Add(Me.btnTemperature)
+        Me.Controls.Add(Me.btnTemperatureView)
         Me.Name = "frmMenu"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "LedTconFirmUp"
@@ -206,6 +228,8 @@ Partial Class frmMenu
     Friend WithEvents btnLedCtrl As System.Windows.Forms.Button
     Friend WithEvents btnLedUnit As System.Windows.Forms.Button
     Friend WithEvents btnMonitor As System.Windows.Forms.Button
+    Friend WithEvents btnTemperature As System.Windows.Forms.Button
+    Friend WithEvents btnTemperatureView As System.Windows.Forms.Button
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents dlgOpen As System.Windows.Forms.OpenFileDialog
 End Class

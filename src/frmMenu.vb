@@ -70,4 +70,12 @@ Public Class frmMenu
     Private Sub btnMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMonitor.Click
         frmMonitor.Show()
     End Sub
+
+    Private Sub btnTemperature_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTemperature.Click
+        frmTemperature.Show()
+    End Sub
+
+    Private Sub btnTemperatureView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTemperatureView.Click
+        frmTemperatureView.Show()
+    End Sub
 End Class

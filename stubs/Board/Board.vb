@@ -1,7 +1,8 @@
 ' Stand-in for the LED-TCON board (a device, not rebuilt here). It answers on one end of a
 ' pseudo-terminal pair what ../shared/BOARD.md lists, from memories it keeps: registers, FPGA RAMs,
 ' EEPROM, EPCS, IRIS ROM and flash. Readings only a real board can take come from a text file of
-' lines "NAME INDEX VALUE" (names below), read again at each request; a missing one is 0.
+' lines "NAME INDEX VALUE", read again at each request; a missing one is 0:
+'   TH a v   thermistor RAM (FPGA RAM 1) address a (0-95) reads v
 ' Usage: mono Board.exe PORT [READINGS-FILE]
 Imports System.IO
 Imports System.IO.Ports
@@ -10,6 +11,7 @@ Imports System.Threading
 Module Board
     Const ACK As Byte = &HF0
     Const FLASH_BLOCK As Integer = 2048
+    Const TH_RAM As Byte = 1
 
     Private m_Register(255) As Byte
     Private m_Ram As New Dictionary(Of Integer, Byte())
@@ -101,7 +103,8 @@ Module Board
             Case &HA7 ' register: read, or write with a value
                 If n = 2 Then Return New Byte() {m_Register(info(1))}
                 If n = 3 Then m_Register(info(1)) = info(2) : Return Ok()
-            Case &HAA ' FPGA RAM: ram bank addr len [data]
+            Case &HAA ' FPGA RAM: ram bank addr len [data]; the thermistor RAM is read from the readings
+                If info(1) = TH_RAM AndAlso n = 5 Then Return Readings("TH", info(3), info(4))
                 Return Access(Ram(info(1), info(2)), info(3), info(4), info, 5)
             Case &HA6 ' EEPROM: aHi aLo lenHi lenLo [data]
                 Return Access(m_Eeprom, info(1) * 256 + info(2), info(3) * 256 + info(4), info, 5)
@@ -179,6 +182,14 @@ Module Board
 
     Function Ok() As Byte()
         Return New Byte() {0}
+    End Function
+
+    Function Readings(ByVal name As String, ByVal start As Integer, ByVal count As Integer) As Byte()
+        Dim data(count - 1) As Byte
+        For i As Integer = 0 To count - 1
+            data(i) = CByte(Reading(name, start + i))
+        Next
+        Return data
     End Function
 
     ''' <summary>
