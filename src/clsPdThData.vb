@@ -158,6 +158,43 @@ Public Class clsPdThData
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Reads back what WriteLogFile wrote: the header, whose SIZE holds the doubled column count,
+    ''' then one grid per MODE block, marking each mode found Exist.
+    ''' </summary>
+    Public Sub ReadLogFile(ByVal pathName As String)
+        Dim lines() As String = IO.File.ReadAllLines(pathName, System.Text.Encoding.Default)
+        Dim i As Integer = 0
+        Do While i < lines.Length
+            Dim pos As Integer = lines(i).IndexOf(": ")
+            If pos > 0 Then
+                Dim value As String = lines(i).Substring(pos + 2)
+                Select Case lines(i).Substring(0, pos)
+                    Case "SUBM VER"
+                        m_SubMVersion = value
+                    Case "FPGA VER"
+                        m_FpgaVersion = value
+                    Case "SIZE"
+                        m_ColSize = CInt(value.Split("x"c)(0)) \ 2
+                        m_RowSize = CInt(value.Split("x"c)(1))
+                    Case "TIME"
+                        m_DateTime = CDate(value)
+                    Case "MODE"
+                        Dim readData As clsPdTHReadData = m_ReadDataArray(Array.IndexOf(DataModeString, value))
+                        For rowIdx As Integer = 0 To m_RowSize - 1
+                            Dim values() As String = lines(i + 1 + rowIdx).Split(","c)
+                            For colIdx As Integer = 0 To m_ColSize - 1
+                                readData.PdThValue(colIdx, rowIdx) = CDbl(values(colIdx))
+                            Next
+                        Next
+                        readData.Exist = True
+                        i += m_RowSize
+                End Select
+            End If
+            i += 1
+        Loop
+    End Sub
+
     Public Sub New()
         ClearAllData()
     End Sub

@@ -34,6 +34,7 @@ Partial Class frmMenu
         Me.btnMonitor = New System.Windows.Forms.Button
         Me.btnTemperature = New System.Windows.Forms.Button
         Me.btnTemperatureView = New System.Windows.Forms.Button
+        Me.btnCheckPdTh = New System.Windows.Forms.Button
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.dlgOpen = New System.Windows.Forms.OpenFileDialog
         Me.SuspendLayout()
@@ -173,6 +174,15 @@ Partial Class frmMenu
         Me.btnTemperatureView.Text = "温度ログ"
         Me.btnTemperatureView.UseVisualStyleBackColor = True
         '
+        'btnCheckPdTh
+        '
+        Me.btnCheckPdTh.Location = New System.Drawing.Point(142, 236)
+        Me.btnCheckPdTh.Name = "btnCheckPdTh"
+        Me.btnCheckPdTh.Size = New System.Drawing.Size(120, 26)
+        Me.btnCheckPdTh.TabIndex = 15
+        Me.btnCheckPdTh.Text = "PD/THチェック"
+        Me.btnCheckPdTh.UseVisualStyleBackColor = True
+        '
         'TextBox1
         '
         Me.TextBox1.Location = New System.Drawing.Point(12, 268)
@@ -181,7 +191,7 @@ Partial Class frmMenu
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(250, 150)
-        Me.TextBox1.TabIndex = 15
+        Me.TextBox1.TabIndex = 16
         '
         'dlgOpen
         '
@@ -208,6 +218,7 @@ Partial Class frmMenu
         Me.Controls.Add(Me.btnMonitor)
         Me.Controls.Add(Me.btnTemperature)
         Me.Controls.Add(Me.btnTemperatureView)
+        Me.Controls.Add(Me.btnCheckPdTh)
         Me.Name = "frmMenu"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "LedTconFirmUp"
@@ -230,6 +241,7 @@ Partial Class frmMenu
     Friend WithEvents btnMonitor As System.Windows.Forms.Button
     Friend WithEvents btnTemperature As System.Windows.Forms.Button
     Friend WithEvents btnTemperatureView As System.Windows.Forms.Button
+    Friend WithEvents btnCheckPdTh As System.Windows.Forms.Button
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents dlgOpen As System.Windows.Forms.OpenFileDialog
 End Class

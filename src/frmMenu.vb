@@ -78,4 +78,8 @@ Public Class frmMenu
     Private Sub btnTemperatureView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTemperatureView.Click
         frmTemperatureView.Show()
     End Sub
+
+    Private Sub btnCheckPdTh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckPdTh.Click
+        frmCheckPdTh.Show()
+    End Sub
 End Class

@@ -3,6 +3,9 @@
 ' EEPROM, EPCS, IRIS ROM and flash. Readings only a real board can take come from a text file of
 ' lines "NAME INDEX VALUE", read again at each request; a missing one is 0:
 '   TH a v   thermistor RAM (FPGA RAM 1) address a (0-95) reads v
+'   MODE i v the PD/TH check reads v at row r, column c, i = r * 100 + c, where MODE is R-ON,
+'            G-ON, B-ON, R-OFF, G-OFF, B-OFF (LEDs lit or not), R-SCAN-OFF, G-SCAN-OFF,
+'            B-SCAN-OFF (register 08 bit 7 set), TH-ON or TH-OFF
 ' Usage: mono Board.exe PORT [READINGS-FILE]
 Imports System.IO
 Imports System.IO.Ports
@@ -20,6 +23,8 @@ Module Board
     Private m_Iris(128 * 1024 - 1) As Byte
     Private m_Flash(48 * FLASH_BLOCK - 1) As Byte
     Private m_ReadingsFile As String = ""
+    Private m_Readings As New Dictionary(Of String, Integer)
+    Private m_ReadingsStamp As String = ""
 
     Sub Main(ByVal args() As String)
         If args.Length > 1 Then m_ReadingsFile = args(1)
@@ -121,6 +126,13 @@ Module Board
                     Case 2 : Fill(m_Iris, 0, m_Iris.Length) : Return Ok()
                     Case 3, 4 : Return Access(m_Iris, Address3(info, 2), info(5) * 256 + info(6), info, 7)
                 End Select
+            Case &HB5 ' PD line: colour line lit scanLine cols -> 4 rows x cols
+                If n = 6 AndAlso info(1) < 3 Then
+                    Dim mode As String = If(m_Register(8) And &H80, "-SCAN-OFF", If(info(3) = 1, "-ON", "-OFF"))
+                    Return LineReadings({"R", "G", "B"}(info(1)) & mode, info(2), info(5))
+                End If
+            Case &HB7 ' TH line: line lit cols -> 4 rows x cols
+                If n = 4 Then Return LineReadings(If(info(2) = 1, "TH-ON", "TH-OFF"), info(1), info(3))
             Case &HF0 ' unit self-test
                 Return New Byte() {AscW("O"), AscW("K")}
             Case &HFF ' self-programming mode, chip id
@@ -184,6 +196,14 @@ Module Board
         Return New Byte() {0}
     End Function
 
+    Function LineReadings(ByVal name As String, ByVal line As Integer, ByVal cols As Integer) As Byte()
+        Dim data(4 * cols - 1) As Byte
+        For i As Integer = 0 To data.Length - 1
+            data(i) = CByte(Reading(name, (line * 4 + i \ cols) * 100 + i Mod cols))
+        Next
+        Return data
+    End Function
+
     Function Readings(ByVal name As String, ByVal start As Integer, ByVal count As Integer) As Byte()
         Dim data(count - 1) As Byte
         For i As Integer = 0 To count - 1
@@ -193,14 +213,22 @@ Module Board
     End Function
 
     ''' <summary>
-    ''' The reading NAME INDEX from the readings file, 0 where it gives none.
+    ''' The reading NAME INDEX from the readings file, 0 where it gives none. The file is read
+    ''' again whenever it has changed; the first line for a reading counts.
     ''' </summary>
     Function Reading(ByVal name As String, ByVal index As Integer) As Integer
         If m_ReadingsFile = "" OrElse Not File.Exists(m_ReadingsFile) Then Return 0
-        For Each line As String In File.ReadAllLines(m_ReadingsFile)
-            Dim f() As String = line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
-            If f.Length = 3 AndAlso f(0) = name AndAlso CInt(f(1)) = index Then Return CInt(f(2))
-        Next
-        Return 0
+        Dim stamp As String = File.GetLastWriteTimeUtc(m_ReadingsFile).Ticks & "/" & New FileInfo(m_ReadingsFile).Length
+        If stamp <> m_ReadingsStamp Then
+            m_Readings.Clear()
+            For Each line As String In File.ReadAllLines(m_ReadingsFile)
+                Dim f() As String = line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+                If f.Length = 3 AndAlso Not m_Readings.ContainsKey(f(0) & " " & CInt(f(1))) Then m_Readings(f(0) & " " & CInt(f(1))) = CInt(f(2))
+            Next
+            m_ReadingsStamp = stamp
+        End If
+        Dim value As Integer = 0
+        m_Readings.TryGetValue(name & " " & index, value)
+        Return value
     End Function
 End Module
