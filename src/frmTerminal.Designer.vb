@@ -24,7 +24,6 @@ Partial Class frmTerminal
         Me.lblPort = New System.Windows.Forms.Label
         Me.cmbPort = New System.Windows.Forms.ComboBox
         Me.btnSet = New System.Windows.Forms.Button
-        Me.lblMessage = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
         'lblPort
@@ -52,20 +51,11 @@ Partial Class frmTerminal
         Me.btnSet.Text = "設定"
         Me.btnSet.UseVisualStyleBackColor = True
         '
-        'lblMessage
-        '
-        Me.lblMessage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lblMessage.Location = New System.Drawing.Point(12, 45)
-        Me.lblMessage.Name = "lblMessage"
-        Me.lblMessage.Size = New System.Drawing.Size(286, 18)
-        Me.lblMessage.TabIndex = 3
-        '
         'frmTerminal
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(310, 75)
-        Me.Controls.Add(Me.lblMessage)
+        Me.ClientSize = New System.Drawing.Size(310, 45)
         Me.Controls.Add(Me.btnSet)
         Me.Controls.Add(Me.cmbPort)
         Me.Controls.Add(Me.lblPort)
@@ -79,5 +69,4 @@ Partial Class frmTerminal
     Friend WithEvents lblPort As System.Windows.Forms.Label
     Friend WithEvents cmbPort As System.Windows.Forms.ComboBox
     Friend WithEvents btnSet As System.Windows.Forms.Button
-    Friend WithEvents lblMessage As System.Windows.Forms.Label
 End Class

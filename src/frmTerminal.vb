@@ -50,6 +50,5 @@ Public Class frmTerminal
     Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
         m_Setting.SetValue(clsSetting.Key.CommPort, cmbPort.Text)
         PortClose()
-        lblMessage.Text = cmbPort.Text
     End Sub
 End Class

@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Reflection
 
 Public Class MenuTests
@@ -28,6 +29,22 @@ Public Class MenuTests
                    Assert.Equal(123, again.Top)
                    Assert.Equal(45, again.Left)
                    again.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryToolButtonOpensItsWindow()
+        Ui.Run(Sub()
+                   Ui.UseBoard()
+                   Dim menu As New Global.LedTconFirmUp.frmMenu
+                   menu.Show()
+                   For Each button In menu.Controls.OfType(Of Button)().Where(Function(b) b IsNot menu.btnFirmUpdate)
+                       Assert.Empty(Ui.Answering(Sub() button.PerformClick()))
+                       Dim window = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "frm" & button.Name.Substring(3))
+                       Assert.True(window.Visible)
+                       window.Close()
+                   Next
+                   menu.Close()
                End Sub)
     End Sub
 End Class
