@@ -127,8 +127,8 @@ Public Class LedTests
                    Assert.Equal("48.88(mA)", monitor.lblIledR.Text)
                    Assert.Equal("49.99%", monitor.lblOnRatioR.Text)
 
-                   ' Registers 51 and 54 are both LMT_PRE/PWM_TD_MAX and LMT_PWM/PWM_TD: at 0 the limit share and the
-                   ' on-ratio are capped at 1, and a zero DAC gives no duty at all.
+                   ' Registers 51 and 54 serve as LMT_PRE/PWM_TD_MAX and LMT_PWM/PWM_TD: with 51 at 0
+                   ' the limit share and the on-ratio are capped at 1; a zero DAC gives no duty.
                    clsRegister.Value(51) = 0
                    clsRegister.Value(9) = 0
                    Ui.Pump(Function() monitor.lblOnRatioR.Text = "100.00%")
