@@ -69,7 +69,7 @@ Public Class RWINIFile
     Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias _
         "WritePrivateProfileStringA" (<MarshalAs(UnmanagedType.LPStr)> ByVal lpAppName As String, _
         <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
-        ByVal lpString As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpString As String, _
         <MarshalAs(UnmanagedType.LPStr)> ByVal lpFileName As String) As Integer
 
     ''' <summary>

@@ -29,5 +29,11 @@ Public Class IniFileTests
         Assert.Equal(-1, ini.GetStringArray("Nowhere", words, "dflt"))
         Assert.Equal(New String() {"dflt"}, words)
 
+        ' A word of Nothing removes the key, a key of Nothing the whole section.
+        ini.writeString("Main", "Name", Nothing)
+        Assert.Equal("none", ini.GetString("Main", "Name", "none"))
+        Assert.Equal("1.5", ini.GetString("Main", "Ratio"))
+        ini.writeString("Other", Nothing, Nothing)
+        Assert.Equal(-1, ini.GetStringArray("Other", words, "dflt"))
     End Sub
 End Class
