@@ -53,6 +53,7 @@ Public Class frmLedUnit
                     .Top = (r * CELL_ROW_HEIGHT) + 100
                     .Height = CELL_ROW_HEIGHT
                     .ScrollBars = RichTextBoxScrollBars.None
+                    .WordWrap = False
 
                     If r = 0 Then
                         .Left = ((c - 1) * CELL_COLUMN_WIDTH) + CELL_COLUMN_HEADER_WIDTH
