@@ -6,13 +6,6 @@ Imports LedTconFirmUp
 ''' Job 17: the PD/TH check with its log, display modes and its two setting dialogs.
 ''' </summary>
 Public Class PdThTests
-    Private Shared Function NewFolder(ByVal name As String) As String
-        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ledtcon-tests", name)
-        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
-        IO.Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     ''' <summary>
     ''' Lit LEDs read 100 and unlit ones 0 everywhere, thermistors 100, but for the cells named.
     ''' </summary>

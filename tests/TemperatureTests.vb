@@ -15,13 +15,6 @@ Public Class TemperatureTests
         IO.File.WriteAllLines(Environment.GetEnvironmentVariable("LEDTCON_READINGS"), lines)
     End Sub
 
-    Private Shared Function NewFolder(ByVal name As String) As String
-        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ledtcon-tests", name)
-        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
-        IO.Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     Private Shared Sub SetLogFolder(ByVal folder As String)
         Dim setting = Ui.Forms.frmTemperatureSetting
         setting.Show()

@@ -68,6 +68,13 @@ Friend Module Ui
         Return True
     End Function
 
+    Public Function NewFolder(ByVal name As String) As String
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ledtcon-tests", name)
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        IO.Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
     Public Function TempFile(ByVal name As String) As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ledtcon-tests")
         IO.Directory.CreateDirectory(dir)
