@@ -1,11 +1,13 @@
 ' Stand-in for the LED-TCON board (a device, not rebuilt here). It answers on one end of a
 ' pseudo-terminal pair what ../shared/BOARD.md lists, from memories it keeps: registers, FPGA RAMs,
 ' EEPROM, EPCS, IRIS ROM and flash. Readings only a real board can take come from a text file of
-' lines "NAME INDEX VALUE", read again at each request; a missing one is 0:
+' lines "NAME INDEX VALUE", read again at each request; a missing one is 0, and a request that
+' meets one outside 0-255 is answered with an error:
 '   TH a v   thermistor RAM (FPGA RAM 1) address a (0-95) reads v
 '   MODE i v the PD/TH check reads v at row r, column c, i = r * 100 + c, where MODE is R-ON,
 '            G-ON, B-ON, R-OFF, G-OFF, B-OFF (LEDs lit or not), R-SCAN-OFF, G-SCAN-OFF,
 '            B-SCAN-OFF (register 08 bit 7 set), TH-ON or TH-OFF
+'   CHIP 0 v the flash chip id is v (03 while none is given)
 ' Usage: mono Board.exe PORT [READINGS-FILE]
 Imports System.IO
 Imports System.IO.Ports
@@ -62,7 +64,7 @@ Module Board
             Dim result() As Byte = Nothing
             Try
                 result = Command(info)
-            Catch ex As IndexOutOfRangeException
+            Catch ex As Exception ' malformed, or a reading outside 0-255: the board fails it
                 result = Nothing
             End Try
             If result Is Nothing Then Return BlFrame(request(0), 2, New Byte() {})
@@ -137,7 +139,7 @@ Module Board
                 Return New Byte() {AscW("O"), AscW("K")}
             Case &HFF ' self-programming mode, chip id
                 If n = 3 AndAlso info(1) = &H55 AndAlso info(2) = &HAA Then Return Ok()
-                If n = 2 AndAlso info(1) = &HFD Then Return New Byte() {3}
+                If n = 2 AndAlso info(1) = &HFD Then Return New Byte() {CByte(If(Reading("CHIP", 0) = 0, 3, Reading("CHIP", 0)))}
             Case &HFE ' reset
                 If n = 3 Then Return Ok()
             Case 1, 6 ' flash mode, back to user mode
