@@ -164,8 +164,8 @@ Public Class clsPdThGrid
     End Function
 
     ''' <summary>
-    ''' Open is tested first. ShortError is returned only when every colour difference is above
-    ''' PdOpenLimit and at least one is at or below PdShortLimit.
+    ''' Short is tested first. OpenError is returned only when every colour difference is above
+    ''' PdShortLimit and at least one is at or below PdOpenLimit.
     ''' </summary>
     Private Function CheckPd(ByVal pdThData As clsPdThData, ByVal col As Integer, ByVal row As Integer) As ErrorStatus
         ' Limits are read from the registry on every call, once per cell, so changed limits apply
@@ -182,10 +182,10 @@ Public Class clsPdThGrid
         greenDiffer = (pdThData.ReadData(clsPdThData.eDataMode.GreenOn).PdThValue(col, row) - pdThData.ReadData(clsPdThData.eDataMode.GreenOff).PdThValue(col, row))
         blueDiffer = (pdThData.ReadData(clsPdThData.eDataMode.BlueOn).PdThValue(col, row) - pdThData.ReadData(clsPdThData.eDataMode.BlueOff).PdThValue(col, row))
         ' One colour at or below the limit is enough to fail the cell.
-        If ((redDiffer <= pdOpenLimit) Or (greenDiffer <= pdOpenLimit) Or (blueDiffer <= pdOpenLimit)) Then
-            Return ErrorStatus.OpenError
-        ElseIf ((redDiffer <= pdShortLimit) Or (greenDiffer <= pdShortLimit) Or (blueDiffer <= pdShortLimit)) Then
+        If ((redDiffer <= pdShortLimit) Or (greenDiffer <= pdShortLimit) Or (blueDiffer <= pdShortLimit)) Then
             Return ErrorStatus.ShortError
+        ElseIf ((redDiffer <= pdOpenLimit) Or (greenDiffer <= pdOpenLimit) Or (blueDiffer <= pdOpenLimit)) Then
+            Return ErrorStatus.OpenError
         Else
             Return ErrorStatus.Ok
         End If

@@ -612,6 +612,8 @@ Partial Public Class frmCheckPdTh
             prbRead.Value = 0
 
         Catch ex As Exception
+            ' A failed measurement still gives the saved drive values back.
+            If bytScanLines IsNot Nothing Then SetDcValue(bytScanLines)
             Throw
         End Try
     End Sub
@@ -642,6 +644,7 @@ Partial Public Class frmCheckPdTh
             prbRead.Value = 0
 
         Catch ex As Exception
+            clsRegister.BitOff(&H8, &H80)
             Throw
         End Try
     End Sub

@@ -39,7 +39,7 @@ Public Class PdThTests
                    clsRegister.Value(0) = 1
                    clsRegister.Value(8) = 0
                    clsRegister.Value(&H3F) = &HB6
-                   WriteReadings("R-ON 0 20", "TH-OFF 1 250", "TH-OFF 2 10", "R-SCAN-OFF 0 7")
+                   WriteReadings("R-ON 0 20", "G-ON 3 4", "TH-OFF 1 250", "TH-OFF 2 10", "R-SCAN-OFF 0 7")
 
                    Dim setting = Ui.Forms.frmPdThSetting
                    setting.Show()
@@ -53,7 +53,8 @@ Public Class PdThTests
                    check.Show()
                    Assert.Empty(Ui.Answering(Sub() check.btnMeas.PerformClick()))
                    Assert.Equal("PDチェック", check.lblDisplayMode.Text)
-                   Assert.Equal({"OPEN", "OK"}, {check.dgvPdTh(1, 1).Value, check.dgvPdTh(2, 1).Value})
+                   ' A difference at or below the short limit (5) is a short, not an open.
+                   Assert.Equal({"OPEN", "OK", "SHRT"}, {check.dgvPdTh(1, 1).Value, check.dgvPdTh(2, 1).Value, check.dgvPdTh(4, 1).Value})
                    Dim scanOnLog = IO.Directory.GetFiles(scanOnFolder, "PhotoDet_*.txt").Single()
                    Dim text = IO.File.ReadAllText(scanOnLog)
                    For Each mode In {"R-ON", "G-ON", "B-ON", "TH-ON", "R-OFF", "G-OFF", "B-OFF", "TH-OFF"}
@@ -108,6 +109,16 @@ Public Class PdThTests
                    Assert.Equal({"OPEN", "OK"}, {check.dgvPdTh(1, 1).Value, check.dgvPdTh(2, 1).Value})
                    Assert.Empty(Ui.Answering(Sub() check.btnLoadData.PerformClick(), scanOffLog))
                    Assert.Equal(1, check.cmbScanMode.SelectedIndex)
+
+                   ' A line the board fails midway: scan and drive registers are given back.
+                   WriteReadings("R-SCAN-OFF 1205 300", "G-ON 1205 300")
+                   Assert.Equal({"通信エラーが発生しました"}, Ui.Answering(Sub() check.btnMeas.PerformClick()))
+                   Assert.Equal(0, clsRegister.Value(8) And &H80)
+                   clsRegister.Value(&H28) = 11
+                   clsRegister.Value(&H6C) = 70
+                   check.cmbScanMode.SelectedIndex = 0
+                   Assert.Equal({"通信エラーが発生しました"}, Ui.Answering(Sub() check.btnMeas.PerformClick()))
+                   Assert.Equal(11, clsRegister.Value(&H28))
                    check.Close()
                End Sub)
     End Sub
