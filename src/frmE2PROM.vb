@@ -25,8 +25,13 @@ Public Class frmE2PROM
         'バイナリファイルバッファ
         StrAddrST = txtStartAddr.Text
         StrAddrED = txtStopAddr.Text
-        AddrST = Convert.ToInt32(StrAddrST, 16)
-        AddrED = Convert.ToInt32(StrAddrED, 16)
+        Try
+            AddrST = Convert.ToInt32(StrAddrST, 16)
+            AddrED = Convert.ToInt32(StrAddrED, 16)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            GoTo ReadEnd
+        End Try
 
         ' The range is inclusive, so 0000–1FFF gives 8192 bytes.
         DataSize = AddrED - AddrST + 1        'データサイズ
@@ -105,8 +110,13 @@ ReadEnd:
         btnStartWrite.Enabled = False
         m_IsStop = False
 
-        AddrST = Convert.ToInt32(txtStartAddr.Text, 16)     '開始アドレス
-        AddrED = Convert.ToInt32(txtStopAddr.Text, 16)      '終わりアドレス
+        Try
+            AddrST = Convert.ToInt32(txtStartAddr.Text, 16)     '開始アドレス
+            AddrED = Convert.ToInt32(txtStopAddr.Text, 16)      '終わりアドレス
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            GoTo WriteEnd
+        End Try
         DataSize = AddrED - AddrST + 1                      'データサイズ
         ReDim ArrEeprom(0 To DataSize - 1)
 

@@ -92,7 +92,7 @@ Public Class frmFlash
 
             '★チップID読込み
             ReadChipId(ChipId)
-            ' Any other chip ID leaves ProgramAreaEnd at 0.
+            ' Any other chip ID stops here, before anything is erased.
             If ChipId = &H3 Then
                 ProgramAreaEnd = PROG_AREA_END_CHIP63
             ElseIf ChipId = &H4 Then
@@ -105,6 +105,8 @@ Public Class frmFlash
                 ProgramAreaEnd = PROG_AREA_END_CHIP67
             ElseIf ChipId = &H8 Then
                 ProgramAreaEnd = PROG_AREA_END_CHIP68
+            Else
+                Throw New Exception("対応していないデバイスです")
             End If
 
             ' Block 29 is inside the range erased and rewritten below, so erasing it here only
@@ -448,6 +450,8 @@ Public Class frmFlash
                 ProgramAreaEnd = PROG_AREA_END_CHIP67
             ElseIf ChipId = &H8 Then
                 ProgramAreaEnd = PROG_AREA_END_CHIP68
+            Else
+                Throw New Exception("対応していないデバイスです")
             End If
 
 
@@ -479,10 +483,7 @@ Public Class frmFlash
                 .Filter = "バイナリファイル(*.bin)|*.bin|全てのファイル|*.*"
                 .OverwritePrompt = True
                 'ダイアログを表示する
-                .ShowDialog()
-                ' The dialog result is not checked; the file is written whenever FileName is not
-                ' empty.
-                If .FileName <> "" Then
+                If .ShowDialog() = DialogResult.OK And .FileName <> "" Then
                     '選択されたファイルに書き込む
                     My.Computer.FileSystem.WriteAllBytes(.FileName, ProgArea, False)
                 End If

@@ -64,6 +64,22 @@ Public Class MemoryToolTests
                    Dim read = IO.File.ReadAllBytes(saved)
                    Assert.Equal((&H2F + 1) * BLOCK, read.Length)
                    AssertProgramAreas(data, read)
+
+                   ' Cancelling a second read-back's save leaves the earlier file as it was.
+                   IO.File.WriteAllBytes(saved, {1})
+                   Assert.Empty(Ui.Answering(Sub() flash.btnStartFlashRead.PerformClick()))
+                   Assert.Equal({CByte(1)}, IO.File.ReadAllBytes(saved))
+
+                   ' A chip id outside the table stops the write before anything is erased.
+                   Dim readings = Environment.GetEnvironmentVariable("LEDTCON_READINGS")
+                   IO.File.WriteAllText(readings, "CHIP 0 9")
+                   Try
+                       Assert.Equal({"対応していないデバイスです"}, Ui.Answering(Sub() flash.btnStartFlashWrite.PerformClick(), file))
+                   Finally
+                       IO.File.Delete(readings)
+                   End Try
+                   Assert.True(New WriteFRM().ReadBlockRom(0, read, read.Length))
+                   AssertProgramAreas(data, read)
                End Sub)
     End Sub
 
@@ -107,6 +123,13 @@ Public Class MemoryToolTests
                    Dim messages = Ui.Answering(Sub() ClickLater(e2prom.btnStop, e2prom.btnStartRead), stopped)
                    Assert.Equal({"処理を中止しました"}, messages)
                    Assert.False(IO.File.Exists(stopped))
+
+                   ' An address that is not hex ends either transfer with a message, and both
+                   ' buttons come back.
+                   e2prom.txtStartAddr.Text = "x"
+                   Assert.Single(Ui.Answering(Sub() e2prom.btnStartRead.PerformClick()))
+                   Assert.Single(Ui.Answering(Sub() e2prom.btnStartWrite.PerformClick()))
+                   Assert.True(e2prom.btnStartRead.Enabled AndAlso e2prom.btnStartWrite.Enabled)
                End Sub)
     End Sub
 
