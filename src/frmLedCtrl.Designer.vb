@@ -1136,7 +1136,7 @@ Partial Class frmLedCtrl
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 536)
+        Me.ClientSize = New System.Drawing.Size(400, 625)
         Me.Controls.Add(Me.GroupBox13)
         Me.Controls.Add(Me.btnLEDInit)
         Me.Controls.Add(Me.GroupBox12)

@@ -356,12 +356,16 @@ Public Class frmLedCtrl
 
         ' The port stays open for the whole sequence. A failed send only shows a message, so later
         ' registers are still written before the port closes.
-        frmTerminal.PortOpen()
+        Try
+            frmTerminal.PortOpen()
 
-        SendRegCommand(&H0, &HD)
-        SendRegCommand(&H50, &H1)
-        SendRegCommand(&H2B, &H2)
-        SendRegCommand(&H35, &H1)
+            SendRegCommand(&H0, &HD)
+            SendRegCommand(&H50, &H1)
+            SendRegCommand(&H2B, &H2)
+            SendRegCommand(&H35, &H1)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
         frmTerminal.PortClose()
 
@@ -381,77 +385,81 @@ Public Class frmLedCtrl
         ' ボタンを無効
         btnLEDUpdate.Enabled = False
         ' Position controls are 1-based, so registers &H30/&H31 receive 0-23 and 0-11.
-        frmTerminal.PortOpen()
+        Try
+            frmTerminal.PortOpen()
 
-        ' パターン位置指定
-        If (rbnSetArea.Checked Or rbnSetUnit.Checked) Then
-            ' パターンx位置設定
-            SendRegCommand(&H30, Convert.ToInt64(nudPosX.Value - 1) And &HFF)
-            ' パターンy位置設定
-            SendRegCommand(&H31, Convert.ToInt64(nudPosY.Value - 1) And &HFF)
-        End If
+            ' パターン位置指定
+            If (rbnSetArea.Checked Or rbnSetUnit.Checked) Then
+                ' パターンx位置設定
+                SendRegCommand(&H30, Convert.ToInt64(nudPosX.Value - 1) And &HFF)
+                ' パターンy位置設定
+                SendRegCommand(&H31, Convert.ToInt64(nudPosY.Value - 1) And &HFF)
+            End If
 
-        System.Threading.Thread.Sleep(30)
+            System.Threading.Thread.Sleep(30)
 
-        ' PLCM閾値設定
-        SendRegCommand(&H36, CInt(tbxLimitThsd.Text) And &HFF)
+            ' PLCM閾値設定
+            SendRegCommand(&H36, CInt(tbxLimitThsd.Text) And &HFF)
 
-        ' PLCMmode、PLCMenable設定
-        SendRegCommand(&H35, ((CByte(cbxBSFmode.Checked)) And &H80) _
-                      Or ((CByte(cbxPLCM.Checked)) And &H1))
+            ' PLCMmode、PLCMenable設定
+            SendRegCommand(&H35, ((CByte(cbxBSFmode.Checked)) And &H80) _
+                          Or ((CByte(cbxPLCM.Checked)) And &H1))
 
-        ' PWMFFF設定
-        SendRegCommand(&HE, ((CByte(cbxPwmFFF.Checked)) And &H80))
+            ' PWMFFF設定
+            SendRegCommand(&HE, ((CByte(cbxPwmFFF.Checked)) And &H80))
 
-        ' 定電流値取得
-        CalDCValue()
+            ' 定電流値取得
+            CalDCValue()
 
-        ' R定電流値設定
-        SendRegCommand(&H28, IledR And &HFF)
-        ' G定電流値設定
-        SendRegCommand(&H29, IledG And &HFF)
-        ' B定電流値設定
-        SendRegCommand(&H2A, IledB And &HFF)
+            ' R定電流値設定
+            SendRegCommand(&H28, IledR And &HFF)
+            ' G定電流値設定
+            SendRegCommand(&H29, IledG And &HFF)
+            ' B定電流値設定
+            SendRegCommand(&H2A, IledB And &HFF)
 
-        ' 定電流レジスタアップデート設定
-        SendRegCommand(&H2B, &H2)
+            ' 定電流レジスタアップデート設定
+            SendRegCommand(&H2B, &H2)
 
-        ' R上位GSデータ設定
-        SendRegCommand(&H14, (CInt(tbxGsR.Text) * &H8 And &HFF00) \ &H100)
-        ' R下位GSデータ設定
-        SendRegCommand(&H15, CInt(tbxGsR.Text) * &H8 And &HFF)
+            ' R上位GSデータ設定
+            SendRegCommand(&H14, (CInt(tbxGsR.Text) * &H8 And &HFF00) \ &H100)
+            ' R下位GSデータ設定
+            SendRegCommand(&H15, CInt(tbxGsR.Text) * &H8 And &HFF)
 
-        ' G上位GSデータ設定
-        SendRegCommand(&H1C, (CInt(tbxGsG.Text) * &H8 And &HFF00) \ &H100)
-        ' G下位GSデータ設定
-        SendRegCommand(&H1D, CInt(tbxGsG.Text) * &H8 And &HFF)
+            ' G上位GSデータ設定
+            SendRegCommand(&H1C, (CInt(tbxGsG.Text) * &H8 And &HFF00) \ &H100)
+            ' G下位GSデータ設定
+            SendRegCommand(&H1D, CInt(tbxGsG.Text) * &H8 And &HFF)
 
-        ' B上位GSデータ設定
-        SendRegCommand(&H24, (CInt(tbxGsB.Text) * &H8 And &HFF00) \ &H100)
-        ' B下位GSデータ設定
-        SendRegCommand(&H25, CInt(tbxGsB.Text) * &H8 And &HFF)
+            ' B上位GSデータ設定
+            SendRegCommand(&H24, (CInt(tbxGsB.Text) * &H8 And &HFF00) \ &H100)
+            ' B下位GSデータ設定
+            SendRegCommand(&H25, CInt(tbxGsB.Text) * &H8 And &HFF)
 
-        ' The GS values above are multiplied by 8 and split into high and low bytes. 4096 gives
-        ' &H8000, sent as &H80 and &H00, and 4095 gives &H7F and &HF8.
-        System.Threading.Thread.Sleep(30)
+            ' The GS values above are multiplied by 8 and split into high and low bytes. 4096 gives
+            ' &H8000, sent as &H80 and &H00, and 4095 gives &H7F and &HF8.
+            System.Threading.Thread.Sleep(30)
 
-        ' LOAD設定
-        SendRegCommand(&H2C, &H1)
+            ' LOAD設定
+            SendRegCommand(&H2C, &H1)
 
-        SendBsfCommand()
-        SendLedCorCommand()
-        SendFreqSwCommand()
+            SendBsfCommand()
+            SendLedCorCommand()
+            SendFreqSwCommand()
 
-        ' Amp goes to the low nibble and threshold to the high nibble. Amp 5 with threshold 3
-        ' gives &H35.
-        SendRegCommand(&H3B, (CByte(tbxLHDRamp.Text) And &HF) _
-                       Or (CByte(tbxLHDRth.Text) * &H10 And &HF0))
+            ' Amp goes to the low nibble and threshold to the high nibble. Amp 5 with threshold 3
+            ' gives &H35.
+            SendRegCommand(&H3B, (CByte(tbxLHDRamp.Text) And &HF) _
+                           Or (CByte(tbxLHDRth.Text) * &H10 And &HF0))
 
-        ' 120-1440 Hz in 120 Hz steps maps to 0-11. Convert.ToInt64 rounds half to even, so a
-        ' typed 180 gives 0.
-        SendRegCommand(&H4, Convert.ToInt64(nudFSDFreq.Value / 120 - 1) And &HF)
+            ' 120-1440 Hz in 120 Hz steps maps to 0-11. Convert.ToInt64 rounds half to even, so a
+            ' typed 180 gives 0.
+            SendRegCommand(&H4, Convert.ToInt64(nudFSDFreq.Value / 120 - 1) And &HF)
 
-        SendLedPatCommand()
+            SendLedPatCommand()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
         frmTerminal.PortClose()
 

@@ -166,9 +166,10 @@ Public Class frmLedUnit
                 End If
             Next
 
-            frmTerminal.PortClose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        Finally
+            frmTerminal.PortClose()
         End Try
     End Sub
 
@@ -206,10 +207,13 @@ Public Class frmLedUnit
                 Next
             Next
 
-            frmTerminal.PortClose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        Finally
+            frmTerminal.PortClose()
         End Try
+        ' The spin boxes take the chosen board's values as read.
+        Call SelectCell(m_SelectedCol, m_SelectedRow)
     End Sub
 
     Private Sub InitData()

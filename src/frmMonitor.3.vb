@@ -517,16 +517,17 @@ Partial Public Class frmMonitor
     End Sub
 
     ''' <summary>
-    ''' Settings are read before the timer is enabled. If this read throws, the timer stays disabled
-    ''' and neither the retry nor polling ever starts.
+    ''' Settings are read before the timer is enabled. If this read throws, the timer still starts
+    ''' and retries it on the next tick.
     ''' </summary>
     Private Sub frmMonitor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             UpdateSetting()
-            Me.Timer1.Enabled = True
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            m_IsUpdateSetting = True
         End Try
+        Me.Timer1.Enabled = True
     End Sub
 End Class

@@ -46,11 +46,17 @@ Public Class LedTests
                    Assert.Equal(&H5D, clsRegister.Value(2))
                    Assert.Equal(&H22, clsRegister.Value(&H3C))
 
-                   ' 5 mA is past the Byte: the update stops with an overflow.
+                   ' 5 mA is past the Byte: the update stops with a message, closes the port and
+                   ' gives the button back.
                    ctrl.nudDcG.Value = 5
-                   Dim ex = Assert.ThrowsAny(Of Exception)(Sub() ctrl.btnLEDUpdate.PerformClick())
-                   Assert.IsType(Of OverflowException)(If(ex.InnerException, ex))
-                   Ui.Forms.frmTerminal.PortClose()
+                   Assert.Single(Ui.Answering(Sub() ctrl.btnLEDUpdate.PerformClick()))
+                   Assert.False(Ui.Forms.frmTerminal.IsOpen)
+                   Assert.True(ctrl.btnLEDUpdate.Enabled)
+
+                   ' A port that cannot be opened: a message, and the button comes back.
+                   Ui.UsePort(Ui.TempFile("no-port"))
+                   Assert.Single(Ui.Answering(Sub() ctrl.btnLEDInit.PerformClick()))
+                   Assert.True(ctrl.btnLEDInit.Enabled)
                    ctrl.Close()
                End Sub)
     End Sub
@@ -82,9 +88,11 @@ Public Class LedTests
                    ' Read fills every cell from the RAM.
                    Dim answer() As Byte = Nothing
                    Assert.True(New clsCommand().SendCommandAndCheckSize(New Byte() {&HAA, 2, 1, (6 - 1) * 16 + 16 - 1, 1, 42}, answer, 1))
+                   Assert.True(New clsCommand().SendCommandAndCheckSize(New Byte() {&HAA, 2, 0, 18, 1, 55}, answer, 1))
                    unit.btnFpgaLucRamRead.PerformClick()
                    Assert.Equal(42, CInt(cells(6, 16).Text.Substring(7, 3)))
-                   Assert.Equal("  (100,255,  7)", cells(2, 3).Text)
+                   Assert.Equal("  ( 55,255,  7)", cells(2, 3).Text)
+                   Assert.Equal(55, unit.nudR.Value)
                    unit.Close()
                End Sub)
     End Sub
@@ -141,6 +149,14 @@ Public Class LedTests
                    Assert.Empty(Ui.Answering(Sub() Ui.Pump(Function() monitor.lblStatus.Text = "通信ができません", 30)))
                    Assert.Equal("通信ができません", monitor.lblStatus.Text)
                    monitor.chkStart.Checked = False
+                   monitor.Close()
+
+                   ' A board that does not answer at load: the timer still starts and reads the
+                   ' settings once the board answers.
+                   monitor = New frmMonitor
+                   Assert.Equal({"通信ができません"}, Ui.Answering(Sub() monitor.Show()))
+                   Ui.UseBoard()
+                   Assert.True(Ui.Pump(Function() monitor.lblverFPGA.Text = "ver.2.13.2"))
                    monitor.Close()
                End Sub)
     End Sub
