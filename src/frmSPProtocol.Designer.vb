@@ -135,7 +135,7 @@ Partial Class frmSPProtocol
         '
         'txtWaitTime
         '
-        Me.txtWaitTime.Location = New System.Drawing.Point(344, -122)
+        Me.txtWaitTime.Location = New System.Drawing.Point(344, 12)
         Me.txtWaitTime.Name = "txtWaitTime"
         Me.txtWaitTime.Size = New System.Drawing.Size(45, 19)
         Me.txtWaitTime.TabIndex = 4

@@ -35,6 +35,7 @@ Public Class frmSPProtocol
         If m_IsLocked = True Then
             Return ErrorCode.Locked
         End If
+        m_IsLocked = True
 
         ' The packet is the index byte, two length bytes, the data and one checksum byte, so it
         ' needs SendData.Length + 4 bytes; ReDim takes the upper bound, hence + 3.

@@ -11,6 +11,7 @@ Public Class frmScript
         Dim i As Object
         Dim tmpsuffer() As Byte = Nothing
         Dim LoopDone As Object
+        Dim ByteNum As Integer
         '
         LoopDone = Nothing
         '
@@ -33,14 +34,16 @@ Public Class frmScript
                 Select Case WordArray(0)
                     Case "send"
                         '送信データをバイト列に格納(
+                        ByteNum = 0
                         For i = 1 To UBound(WordArray)
                             ' Split on Lf leaves a CR that Split() turns into a trailing empty
-                            ' word; such words are skipped.
+                            ' word, and two spaces give an empty word; such words are skipped.
                             If (WordArray(i) <> vbCr) And WordArray(i) <> "" Then
-                                ' Byte index follows word position, so "send 01 FF" fills bytes 0
+                                ' Bytes follow the words in order, so "send 01  FF" fills bytes 0
                                 ' and 1 with 1 and 255.
-                                ReDim Preserve tmpsuffer(i - 1)
-                                tmpsuffer(i - 1) = Val("&h" & WordArray(i))
+                                ReDim Preserve tmpsuffer(ByteNum)
+                                tmpsuffer(ByteNum) = Val("&h" & WordArray(i))
+                                ByteNum += 1
                             End If
                         Next
                         frmBLProtocol.SendAndReceive(tmpsuffer, LoopDone)
@@ -67,6 +70,9 @@ Public Class frmScript
     '   待ち時間後、抜ける
     Private Sub waitMillisec(ByVal waitTime)
         m_IsTimeOver = False
+        ' A Windows Forms timer rejects an interval below 1, so a zero or non-numeric wait
+        ' becomes 1 ms.
+        If waitTime < 1 Then waitTime = 1
         Timer1.Interval = waitTime
         Timer1.Enabled = True
         ' Pumps messages until Timer1_Tick sets the flag or Stop is clicked.

@@ -58,6 +58,20 @@ Public Class SerialLineTests
                    Assert.Equal("0006", sp.txtTxLen.Text)
                    Assert.Equal("F2", sp.txtTxCS.Text)
                    Assert.Equal("05 00 06 01 02 F2", sp.txtRxData.Text)
+
+                   ' A second send while the first awaits its reply is refused as locked.
+                   Ui.UsePort(Environment.GetEnvironmentVariable("LEDTCON_DEAD"))
+                   sp.txtWaitTime.Text = "500"
+                   Dim nested As frmSPProtocol.ErrorCode = frmSPProtocol.ErrorCode.Normal
+                   Dim again As New Timer With {.Interval = 100}
+                   AddHandler again.Tick, Sub()
+                                              again.Stop()
+                                              nested = sp.SendAndReceiveData(5, New Byte() {1}, Nothing)
+                                          End Sub
+                   again.Start()
+                   sp.btnSend.PerformClick()
+                   Assert.Equal(frmSPProtocol.ErrorCode.Locked, nested)
+                   sp.txtWaitTime.Text = "100"
                End Sub)
     End Sub
 
@@ -71,6 +85,11 @@ Public Class SerialLineTests
                    script.btnExec.PerformClick()
                    Assert.Equal(&H11, clsRegister.Value(&H21))
                    Assert.Equal(&H22, clsRegister.Value(&H22))
+
+                   ' A zero wait, and two spaces between bytes.
+                   script.txtScript.Text = "wait 0" & vbCrLf & "send A7 25  55"
+                   script.btnExec.PerformClick()
+                   Assert.Equal(&H55, clsRegister.Value(&H25))
 
                    Dim file = Ui.TempFile("script.txt")
                    IO.File.WriteAllText(file, "send A7 23 33" & vbLf)
