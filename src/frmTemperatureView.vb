@@ -476,6 +476,7 @@ Partial Public Class frmTemperatureView
         btnReLoadLog.Enabled = False
         Try
             Call LoadLog()
+            Call ChangeMeasData(nudDatanum.Value - 1)
         Catch ex As Exception
             MsgBox("ファイル読み込みでエラーが発生しました" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         End Try

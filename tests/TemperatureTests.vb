@@ -104,6 +104,10 @@ Public Class TemperatureTests
                    IO.File.WriteAllLines(log, lines.Take(Array.IndexOf(lines, "SEQ: 002")))
                    view.btnReLoadLog.PerformClick()
                    Assert.Equal("1", view.lblDataNumMax.Text)
+                   ' With the spinner left where it is, reload shows the file's new values.
+                   IO.File.WriteAllText(log, IO.File.ReadAllText(log).Replace("MAX: 50.0", "MAX: 55.0"))
+                   view.btnReLoadLog.PerformClick()
+                   Assert.Equal("55.0", view.lblMax.Text)
 
                    Dim empty = Ui.TempFile("empty-log.txt")
                    IO.File.WriteAllText(empty, "SUBM VER: 1.2.3" & vbCrLf)
