@@ -35,12 +35,14 @@ Public Class clsPdThSetting
     Public Function GetValue(ByVal key As eKeys) As String
         Dim thisRegKey As Microsoft.Win32.RegistryKey = GetRegkey(SECTION_NAME)
         ' A missing value returns the default from m_Setting.
-        Return thisRegKey.GetValue(m_Setting(key).KeyString, m_Setting(key).DefaultValue)
+        GetValue = thisRegKey.GetValue(m_Setting(key).KeyString, m_Setting(key).DefaultValue)
+        thisRegKey.Close()
     End Function
 
     Public Sub SetValue(ByVal key As eKeys, ByVal value As String)
         Dim thisRegKey As Microsoft.Win32.RegistryKey = GetRegkey(SECTION_NAME)
         thisRegKey.SetValue(m_Setting(key).KeyString, value)
+        thisRegKey.Close()
     End Sub
 
     Private Function GetRegkey(ByVal section As String) As Microsoft.Win32.RegistryKey

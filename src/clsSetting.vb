@@ -19,12 +19,14 @@ Public Class clsSetting
     Public Sub SetValue(ByVal Key As Key, ByVal Value As String)
         Dim Regkey As Object = GetRegkey()
         Regkey.SetValue(mc_CodeAndDefault(Int(Key * 2)), Value)
+        Regkey.Close()
     End Sub
 
     Public Function GetValue(ByVal Key As Key) As String
         Dim Regkey As Object = GetRegkey()
         ' The default is returned while no value is stored.
         GetValue = CStr(Regkey.GetValue(mc_CodeAndDefault(Int(Key * 2)), mc_CodeAndDefault(Int(Key * 2 + 1))))
+        Regkey.Close()
     End Function
 
     Private Function GetRegkey() As RegistryKey

@@ -158,7 +158,10 @@ ReadEnd:
 
             pgbIris.Value = 0
 
-            SetIrisRomMode(True)
+            If SetIrisRomMode(True) = False Then
+                MsgBox("ROM Mode Failed", MsgBoxStyle.Exclamation)
+                GoTo WriteEnd
+            End If
 
             ' Blocks that are all 0xFF are never sent below, so they rely on this erase having
             ' left them at 0xFF.

@@ -27,11 +27,13 @@ Public Class frmTemperatureSetting
         ' If no value is stored yet, the default comes back, so the box opens empty on first use.
         GetValue = CStr(regkey.GetValue(m_Setting(key).KeyString,
                          m_Setting(key).DefaultValue))
+        regkey.Close()
     End Function
 
     Public Sub SetValue(ByVal key As eKeys, ByVal value As String)
         Dim regkey As RegistryKey = GetRegkey(SECTION_NAME)
         regkey.SetValue(m_Setting(key).KeyString, value)
+        regkey.Close()
     End Sub
 
     Private Sub btnFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder.Click
