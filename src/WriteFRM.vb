@@ -96,13 +96,14 @@ Public Class WriteFRM
             Dim ChipID As Byte
             ReadChipId(ChipID)
             ' ID 3 gives end block 0x2F, so area 1 covers blocks 0x20 to 0x2F (16 blocks, 32 KiB).
-            ' Any ID outside 3 to 8 leaves EndBlock at 0, and the area 1 loops then do not run.
+            ' Any ID outside 3 to 8 leaves EndBlock at 0 and stops here, before anything is erased.
             If ChipID = 3 Then EndBlock = PROG_AREA_END_CHIP63
             If ChipID = 4 Then EndBlock = PROG_AREA_END_CHIP64
             If ChipID = 5 Then EndBlock = PROG_AREA_END_CHIP65
             If ChipID = 6 Then EndBlock = PROG_AREA_END_CHIP66
             If ChipID = 7 Then EndBlock = PROG_AREA_END_CHIP67
             If ChipID = 8 Then EndBlock = PROG_AREA_END_CHIP68
+            If EndBlock = 0 Then Throw New Exception("Chip Id Error")
             MenuForm.TextBox1.AppendText(" DONE" & vbCrLf)
 
             'Signature消去

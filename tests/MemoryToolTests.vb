@@ -19,6 +19,20 @@ Public Class MemoryToolTests
         Return data
     End Function
 
+    ''' <summary>
+    ''' Answers what body shows, as Ui.Answering does, while the stand-in reports chip id 09, which
+    ''' no table holds.
+    ''' </summary>
+    Private Shared Function WithUnknownChip(ByVal body As Action, ByVal file As String) As List(Of String)
+        Dim readings = Environment.GetEnvironmentVariable("LEDTCON_READINGS")
+        IO.File.WriteAllText(readings, "CHIP 0 9")
+        Try
+            Return Ui.Answering(body, file)
+        Finally
+            IO.File.Delete(readings)
+        End Try
+    End Function
+
     Private Shared Sub AssertProgramAreas(ByVal expected() As Byte, ByVal flash() As Byte)
         Assert.Equal(expected.Take(&H1E * BLOCK), flash.Take(&H1E * BLOCK))
         Assert.Equal(expected.Skip(&H20 * BLOCK), flash.Skip(&H20 * BLOCK).Take(expected.Length - &H20 * BLOCK))
@@ -37,6 +51,11 @@ Public Class MemoryToolTests
                    Assert.EndsWith("Complete!" & vbCrLf, menu.TextBox1.Text)
 
                    Dim flash((&H2F + 1) * BLOCK - 1) As Byte
+                   Assert.True(New WriteFRM().ReadBlockRom(0, flash, flash.Length))
+                   AssertProgramAreas(data, flash)
+
+                   ' A chip id outside the table ends in an error before anything is erased.
+                   Assert.Equal({"Chip Id Error"}, WithUnknownChip(Sub() menu.btnFirmUpdate.PerformClick(), file))
                    Assert.True(New WriteFRM().ReadBlockRom(0, flash, flash.Length))
                    AssertProgramAreas(data, flash)
 
@@ -71,13 +90,7 @@ Public Class MemoryToolTests
                    Assert.Equal({CByte(1)}, IO.File.ReadAllBytes(saved))
 
                    ' A chip id outside the table stops the write before anything is erased.
-                   Dim readings = Environment.GetEnvironmentVariable("LEDTCON_READINGS")
-                   IO.File.WriteAllText(readings, "CHIP 0 9")
-                   Try
-                       Assert.Equal({"対応していないデバイスです"}, Ui.Answering(Sub() flash.btnStartFlashWrite.PerformClick(), file))
-                   Finally
-                       IO.File.Delete(readings)
-                   End Try
+                   Assert.Equal({"対応していないデバイスです"}, WithUnknownChip(Sub() flash.btnStartFlashWrite.PerformClick(), file))
                    Assert.True(New WriteFRM().ReadBlockRom(0, read, read.Length))
                    AssertProgramAreas(data, read)
                End Sub)
