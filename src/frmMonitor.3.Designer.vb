@@ -1,4 +1,0 @@
-Partial Class frmMonitor
-    Inherits System.Windows.Forms.Form
-
-End Class
