@@ -235,7 +235,7 @@ Public Class WriteFRM
         Dim ReceiveData As Byte() = Nothing
         Dim ret As Boolean = False
 
-        SendData(0) = &HFF
+        SendData(0) = COM_SELF_UPDATE
         SendData(1) = &H55
         SendData(2) = &HAA
 

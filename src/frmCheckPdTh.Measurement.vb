@@ -480,7 +480,7 @@ Partial Public Class frmCheckPdTh
         Dim intSize As Integer
 
         Try
-            bytCmdBuf(0) = &HA7
+            bytCmdBuf(0) = clsCommand.COM_REGISTER
             bytCmdBuf(1) = &H0
             intSize = 1
             ' When the send fails, an exception is thrown, and btnMeas_Click shows it in a message
@@ -508,7 +508,7 @@ Partial Public Class frmCheckPdTh
         Dim strVersion3 As String
 
         Try
-            bytCmdBuf(0) = &HA7
+            bytCmdBuf(0) = clsCommand.COM_REGISTER
             bytCmdBuf(1) = &H3F
             intSize = 1
             If m_Command.SendCommandAndCheckSize(bytCmdBuf, bytData, intSize, 200, 3) = False Then
@@ -541,7 +541,7 @@ Partial Public Class frmCheckPdTh
         Dim strVersion3 As String
 
         Try
-            bytCmdBuf(0) = &HA7
+            bytCmdBuf(0) = clsCommand.COM_REGISTER
             bytCmdBuf(1) = &H40
             intSize = 1
             If m_Command.SendCommandAndCheckSize(bytCmdBuf, bytData, intSize, 200, 3) = False Then

@@ -46,7 +46,7 @@ Public Class frmE2PROM
                 GoTo ReadEnd
             End If
             '送信バッファの設定
-            SendCommand(0) = &HA6                          'E1PROMアドレス読み込みコマンド
+            SendCommand(0) = clsCommand.COM_E2PROM         'E1PROMアドレス読み込みコマンド
             ' Only 16 address bits are sent. For example, 0x1F80 goes out as 0x1F and 0x80.
             SendCommand(1) = (Loopi And &HFF00) \ &H100    '上位アドレス
             SendCommand(2) = Loopi And &HFF                '下位アドレス
@@ -167,7 +167,7 @@ ReadEnd:
             ' The upper bound 4 + length gives 5 header bytes plus the data bytes.
             ReDim SendCommand(4 + RemainderLength)
 
-            SendCommand(0) = &HA6                          'E1PROMアドレス書き込みコマンド
+            SendCommand(0) = clsCommand.COM_E2PROM         'E1PROMアドレス書き込みコマンド
             SendCommand(1) = (Loopi And &HFF00) \ &H100    '上位アドレス
             SendCommand(2) = Loopi And &HFF                '下位アドレス
             ' The length is at most WRITE_BLOCK_SIZE (32), so the high byte is always 0.

@@ -244,7 +244,7 @@ Public Class frmEpcs
         Dim SendPacketData(2) As Byte
         Dim ReceiveData As Object = Nothing
         Dim Retry As Boolean = False
-        SendPacketData(0) = &HA8
+        SendPacketData(0) = clsCommand.COM_EPCS
         SendPacketData(1) = EPCS_CMD_MODE
         If IsOn Then
             SendPacketData(2) = 1
@@ -260,7 +260,7 @@ Public Class frmEpcs
         Dim SendPacketData(1) As Byte
         Dim ReceiveData As Object = Nothing
         Dim Retry As Boolean = False
-        SendPacketData(0) = &HA8
+        SendPacketData(0) = clsCommand.COM_EPCS
         If IsOn Then
             SendPacketData(1) = EPCS_COM_CONFIG_MODE_ON
         Else
@@ -276,7 +276,7 @@ Public Class frmEpcs
         Dim ReceiveData As Object = Nothing
         Dim Retry As Boolean = False
 
-        SendPacketData(0) = &HA8
+        SendPacketData(0) = clsCommand.COM_EPCS
         SendPacketData(1) = EPCS_COM_ROM_RELOAD
         m_Command.SendCommandAndCheckSize(SendPacketData, ReceiveData, 0, 200, &H3)
     End Sub
@@ -284,7 +284,7 @@ Public Class frmEpcs
 
     Private Function GetMemorySize() As Integer
         Dim MemoryMode As Integer
-        Dim SendPacketData() As Byte = {&HA8, EPCS_COM_READ_CHIP_ID}
+        Dim SendPacketData() As Byte = {clsCommand.COM_EPCS, EPCS_COM_READ_CHIP_ID}
         Dim ReceiveData As Object = Nothing
         Dim MemorySize As Integer
 
@@ -311,7 +311,7 @@ Public Class frmEpcs
     End Function
 
     Private Function ReadBytes(ByVal Address As Integer, ByVal Size As Integer) As Byte()
-        Dim SendPacketData() As Byte = {&HA8, AS_READ_BYTES, &H3, &H0, &H0, &H0, CByte(Size)}
+        Dim SendPacketData() As Byte = {clsCommand.COM_EPCS, AS_READ_BYTES, &H3, &H0, &H0, &H0, CByte(Size)}
         Dim ReceiveData As Object = Nothing
 
         ' Int of the floating division floors the value before masking, giving the high address
@@ -328,7 +328,7 @@ Public Class frmEpcs
     End Function
 
     Private Function ReadBytes2(ByVal Address As Integer, ByVal Size As Integer) As Byte()
-        Dim SendPacketData() As Byte = {&HA8, EPCS_COM_READ_BLOCK, &H0, &H0, &H0, &H0, &H0}
+        Dim SendPacketData() As Byte = {clsCommand.COM_EPCS, EPCS_COM_READ_BLOCK, &H0, &H0, &H0, &H0, &H0}
         Dim ReceiveData As Object = Nothing
 
         ' The 24-bit address is sent high byte first, followed by a 16-bit size. For example,
@@ -349,7 +349,7 @@ Public Class frmEpcs
     Private Sub WriteBytes(ByVal Address As Integer, ByVal WriteData() As Byte)
         Dim SendPacketData(WriteData.Length + 5) As Byte
         Dim ReceiveData As Object = Nothing
-        SendPacketData(0) = &HA8
+        SendPacketData(0) = clsCommand.COM_EPCS
         SendPacketData(1) = AS_PAGE_PROGRAM
         ' This byte counts the 3 address bytes plus the data. CByte overflows if WriteData is
         ' longer than 252 bytes.
@@ -372,7 +372,7 @@ Public Class frmEpcs
         ' The packet is 7 header bytes followed by the data.
         Dim SendPacketData(WriteData.Length + 6) As Byte
         Dim ReceiveData As Object = Nothing
-        SendPacketData(0) = &HA8
+        SendPacketData(0) = clsCommand.COM_EPCS
         SendPacketData(1) = EPCS_COM_WRITE_VERIVY
         ' This uses the same layout as ReadBytes2 plus the data. A 256-byte block sends length
         ' bytes 01 00.
@@ -392,7 +392,7 @@ Public Class frmEpcs
     End Sub
 
     Private Sub SetWriteEnable()
-        Dim SendPacketData() As Byte = {&HA8, AS_WRITE_ENABLE}
+        Dim SendPacketData() As Byte = {clsCommand.COM_EPCS, AS_WRITE_ENABLE}
         Dim ReceiveData As Object = Nothing
 
         If Not m_Command.SendCommandAndCheckSize(SendPacketData, ReceiveData, 1, 200, &H3) Then
@@ -402,7 +402,7 @@ Public Class frmEpcs
     End Sub
 
     Private Sub EraseBulk()
-        Dim SendPacketData() As Byte = {&HA8, AS_ERASE_BULK}
+        Dim SendPacketData() As Byte = {clsCommand.COM_EPCS, AS_ERASE_BULK}
         Dim ReceiveData As Object = Nothing
 
         If Not m_Command.SendCommandAndCheckSize(SendPacketData, ReceiveData, 1, BULK_ERASE_WAIT_TIME, &H3) Then
@@ -416,7 +416,7 @@ Public Class frmEpcs
     End Sub
 
     Private Sub EraseBulk2()
-        Dim SendPacketData() As Byte = {&HA8, EPCS_COM_ERASE_BULK}
+        Dim SendPacketData() As Byte = {clsCommand.COM_EPCS, EPCS_COM_ERASE_BULK}
         Dim ReceiveData As Object = Nothing
 
         If Not m_Command.SendCommandAndCheckSize(SendPacketData, ReceiveData, 1, BULK_ERASE_WAIT_TIME, &H3) Then

@@ -207,7 +207,7 @@ Public Class frmFlash
 
         Dim SendData(2) As Byte
         Dim OutData As Object = Nothing, bResult As Boolean = False
-        SendData(0) = &HFF
+        SendData(0) = COM_SELF_UPDATE
         SendData(1) = &H55
         SendData(2) = &HAA
         ' Sends FF 55 AA and expects 2 reply bytes; the IsOn argument is not used.

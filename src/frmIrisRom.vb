@@ -75,7 +75,7 @@ Public Class frmIrisRom
             End If
 
             'Read
-            ReadCmd(0) = &HB8
+            ReadCmd(0) = COM_IRIS_ROM
             ReadCmd(1) = IRIS_ROM_READ
             ' The start address goes out as three bytes, high byte first, and the length as two.
             ' For example, offset 0x1FE02 gives 01 FE 02.
@@ -245,7 +245,7 @@ WriteEnd:
 
         Dim RetryCnt As Integer = 0
 
-        Buff(0) = &HB8
+        Buff(0) = COM_IRIS_ROM
         Buff(1) = IRIS_ROM_CONTROL
 
         If IsOn Then
@@ -275,7 +275,7 @@ WriteEnd:
 
         Dim RetryCnt As Integer = 0
 
-        Buff(0) = &HB8
+        Buff(0) = COM_IRIS_ROM
         Buff(1) = IRIS_ROM_ERASE
 
         If m_Command.SendCommandAndCheckSize(Buff, RespData, 1, CHIP_ERASE_WAIT_TIME, 3) = False Then
@@ -298,7 +298,7 @@ WriteEnd:
         Dim RespData As Object = Nothing
         Dim i As Integer
 
-        Buff(0) = &HB8
+        Buff(0) = COM_IRIS_ROM
         Buff(1) = IRIS_ROM_WRITE
         ' This uses the same address layout as the read command. A length of 256 goes out as 01
         ' 00.

@@ -79,7 +79,7 @@ Public Class frmLedCtrl
             ReDim sendData(2)
             readData = Nothing
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H1
             ' CByte(True) is 255, so each And keeps only its mask bit. Bit 2 is blue correction,
             ' and bits 4-6 are set when white balance, temperature or luminance correction is OFF.
@@ -139,7 +139,7 @@ Public Class frmLedCtrl
                 TyPatArea = &H0
             End If
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H2
             ' Bits 0-1 hold the mode, bits 2-4 the R/G/B enables and bits 5-7 the area. The
             ' defaults (A3C, all colours) give &H1C.
@@ -179,7 +179,7 @@ Public Class frmLedCtrl
                 wk = &H0
             End If
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H39
             ' Bits 0-1 hold the frequency (480 Hz = 3), bit 2 auto switch, and bits 3-7 the
             ' threshold times 8. Threshold 31 gives &HF8, and larger values wrap, so 33 acts as 1.
@@ -242,7 +242,7 @@ Public Class frmLedCtrl
             wkstp = CByte(tbxBSFStep.Text) * &H10
             wkitvl = CByte(tbxBSFItvl.Text) * &H40
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H3C
             sendData(2) = (wkx And &H3) _
                 Or (wky And &HC) _
@@ -272,7 +272,7 @@ Public Class frmLedCtrl
             ReDim sendData(2)
             readData = Nothing
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = address
             sendData(2) = data
 
@@ -327,7 +327,7 @@ Public Class frmLedCtrl
         ' senders, it throws to the caller on failure because there is no value to return. It does
         ' not open the port itself.
         Dim readData As Object
-        Dim sendData As Byte() = {&HA7, &H0}
+        Dim sendData As Byte() = {clsCommand.COM_REGISTER, &H0}
         Dim ret As Byte
 
         ' 値の初期化

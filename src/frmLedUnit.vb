@@ -148,7 +148,7 @@ Public Class frmLedUnit
             Dim txData(5) As Byte
             Dim rxData As Object = Nothing
 
-            txData(0) = &HAA
+            txData(0) = clsCommand.COM_FPGA_RAM
             txData(1) = &H2
 
             frmTerminal.PortOpen()
@@ -185,7 +185,7 @@ Public Class frmLedUnit
             Dim txData(4) As Byte
             Dim rxData As Object = Nothing
 
-            txData(0) = &HAA
+            txData(0) = clsCommand.COM_FPGA_RAM
             txData(1) = &H2
 
             frmTerminal.PortOpen()

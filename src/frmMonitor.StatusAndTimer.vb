@@ -488,7 +488,7 @@ Partial Public Class frmMonitor
     ''' </summary>
     Private Function ReadRegister(ByVal address As Byte) As Byte
         '通信コマンドの準備
-        Dim txData() As Byte = {167, 0}
+        Dim txData() As Byte = {clsCommand.COM_REGISTER, 0}
         Dim rxData As Object = Nothing
         txData(1) = address
         If m_Command.SendCommandAndCheckSize(txData, rxData, 1, 200, 3) Then

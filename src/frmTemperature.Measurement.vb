@@ -570,7 +570,7 @@ Partial Public Class frmTemperature
             Dim sendData(1) As Byte
             Dim recvData As Byte()
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H0
 
             If m_Command.SendCommandAndCheckSize(sendData, recvData, 1, 200, 3) = False Then
@@ -588,7 +588,7 @@ Partial Public Class frmTemperature
         Try
             Dim sendData(1) As Byte
             Dim recvData As Byte()
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H3F
 
             If m_Command.SendCommandAndCheckSize(sendData, recvData, 1, 200, 3) = False Then
@@ -612,7 +612,7 @@ Partial Public Class frmTemperature
             Dim sendData(1) As Byte
             Dim recvData As Byte()
 
-            sendData(0) = &HA7
+            sendData(0) = clsCommand.COM_REGISTER
             sendData(1) = &H40
 
             If m_Command.SendCommandAndCheckSize(sendData, recvData, 1, 200, 3) = False Then
