@@ -588,10 +588,10 @@ Partial Public Class frmCheckPdTh
             ' The low two bits of register 111 are read before bit &H80 of register &H08 is
             ' changed, and only the scan-on pass gets this line value. The scan-off pass always
             ' passes 0.
-            curLine = CByte(clsRegister.Value(111) And 3)
+            curLine = CByte(clsRegister.Value(clsRegister.Addr_LED_SCAN_WAIT) And 3)
             ' Clearing bit &H80 of register &H08 is the scan-on state, as the ScanOFF/ScanON pair
             ' in MeasScanOff shows. Both passes of the loop run with this bit cleared.
-            clsRegister.BitOff(&H8, &H80)
+            clsRegister.BitOff(clsRegister.Addr_OpenDetectColor, &H80)
 
             For i = 0 To intLoopNum - 1
                 'ScanOff測定
@@ -626,7 +626,7 @@ Partial Public Class frmCheckPdTh
             prbRead.Value = 0
 
             'ScanOFF
-            clsRegister.BitOn(&H8, &H80)
+            clsRegister.BitOn(clsRegister.Addr_OpenDetectColor, &H80)
 
             '全分割数
             If chgPdthData.RowSize = 28 Then intLoopNum = 7 Else intLoopNum = 6
@@ -638,13 +638,13 @@ Partial Public Class frmCheckPdTh
             Next i
 
             'ScanON
-            clsRegister.BitOff(&H8, &H80)
+            clsRegister.BitOff(clsRegister.Addr_OpenDetectColor, &H80)
 
             SetScanMode(eScanMode.ScanOff)
             prbRead.Value = 0
 
         Catch ex As Exception
-            clsRegister.BitOff(&H8, &H80)
+            clsRegister.BitOff(clsRegister.Addr_OpenDetectColor, &H80)
             Throw
         End Try
     End Sub
@@ -695,7 +695,7 @@ Partial Public Class frmCheckPdTh
 
         Try
             For ch = 0 To 2
-                ScanLines(ch) = clsRegister.Value(CByte(&H28 + ch))
+                ScanLines(ch) = clsRegister.Value(CByte(clsRegister.Addr_DC_R + ch))
             Next
 
             Return ScanLines
@@ -713,7 +713,7 @@ Partial Public Class frmCheckPdTh
         Dim i As Integer
 
         For i = 0 To 2
-            RegValue(i) = clsRegister.Value(CByte(&H6C + i))
+            RegValue(i) = clsRegister.Value(CByte(clsRegister.Addr_DC_R_PD + i))
         Next
         SetDcValue(RegValue)
     End Sub
@@ -723,12 +723,12 @@ Partial Public Class frmCheckPdTh
 
         Try
             For i = 0 To 2
-                clsRegister.Value(CByte(&H28 + i)) = DcValue(i)
+                clsRegister.Value(CByte(clsRegister.Addr_DC_R + i)) = DcValue(i)
             Next
             ' These two writes come only after all three values are in place. The measuring path
             ' and the restoring path both go through this same order.
-            clsRegister.BitOn(&H2B, 2)
-            clsRegister.Value(&H2C) = 1
+            clsRegister.BitOn(clsRegister.Addr_DCValueSelect, 2)
+            clsRegister.Value(clsRegister.Addr_WBUpdateEnable) = 1
 
         Catch ex As Exception
             Throw

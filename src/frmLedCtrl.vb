@@ -361,7 +361,7 @@ Public Class frmLedCtrl
 
             SendRegCommand(&H0, &HD)
             SendRegCommand(&H50, &H1)
-            SendRegCommand(&H2B, &H2)
+            SendRegCommand(clsRegister.Addr_DCValueSelect, &H2)
             SendRegCommand(&H35, &H1)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
@@ -412,14 +412,14 @@ Public Class frmLedCtrl
             CalDCValue()
 
             ' R定電流値設定
-            SendRegCommand(&H28, IledR And &HFF)
+            SendRegCommand(clsRegister.Addr_DC_R, IledR And &HFF)
             ' G定電流値設定
-            SendRegCommand(&H29, IledG And &HFF)
+            SendRegCommand(clsRegister.Addr_DC_G, IledG And &HFF)
             ' B定電流値設定
-            SendRegCommand(&H2A, IledB And &HFF)
+            SendRegCommand(clsRegister.Addr_DC_B, IledB And &HFF)
 
             ' 定電流レジスタアップデート設定
-            SendRegCommand(&H2B, &H2)
+            SendRegCommand(clsRegister.Addr_DCValueSelect, &H2)
 
             ' R上位GSデータ設定
             SendRegCommand(&H14, (CInt(tbxGsR.Text) * &H8 And &HFF00) \ &H100)
@@ -441,7 +441,7 @@ Public Class frmLedCtrl
             System.Threading.Thread.Sleep(30)
 
             ' LOAD設定
-            SendRegCommand(&H2C, &H1)
+            SendRegCommand(clsRegister.Addr_WBUpdateEnable, &H1)
 
             SendBsfCommand()
             SendLedCorCommand()

@@ -340,9 +340,9 @@ Partial Public Class frmMonitor
         vdacR = ReadRegister(8)
         vdacG = ReadRegister(9)
         vdacB = ReadRegister(10)
-        iveR = ReadRegister(40)
-        iveG = ReadRegister(41)
-        iveB = ReadRegister(42)
+        iveR = ReadRegister(clsRegister.Addr_DC_R)
+        iveG = ReadRegister(clsRegister.Addr_DC_G)
+        iveB = ReadRegister(clsRegister.Addr_DC_B)
 
         ' Each DAC byte is treated as the top 8 bits of a 12-bit value with the low nibble filled.
         ' So 255 gives 4095/4095 = 1.0, and 128 gives 2063/4095, about 0.504. The literal 16 is an
