@@ -26,8 +26,8 @@ Public Class clsPdThGrid
             .RowTemplate.ReadOnly = True
             .RowCount = RowCount + 1
             .ColumnCount = ColCount + 1
-            ' The header column is GRID_ROW_HEIGHT (18) wide, the same 18 added in AllCellWidth.
-            .Columns(0).Width = GRID_ROW_HEIGHT
+            ' The header column is 18 wide, the same 18 added in AllCellWidth.
+            .Columns(0).Width = 18
             For colIdx As Integer = 1 To .ColumnCount - 1
                 .Item(colIdx, 0).Value = Format(colIdx * 2 - 1, "00") & " " & Format(colIdx * 2, "00")
                 .Item(colIdx, 0).Style.BackColor = Color.LightGray

@@ -14,9 +14,8 @@ Public Class clsTempGrid
   'Grid全体の高さ
   Public ReadOnly Property AllCellHeight As Integer
     Get
-      ' Uses the column width for rows too, which works only while both sizes are 36. Example: 13
-      ' rows gives 36*12+18 = 450, where 18 is the title row.
-      Return GRID_COLUMN_WIDTH * (RowCount - 1) + 18
+      ' Example: 13 rows gives 36*12+18 = 450, where 18 is the title row.
+      Return GRID_ROW_HEIGHT * (RowCount - 1) + 18
     End Get
   End Property
   'Grid全体の幅

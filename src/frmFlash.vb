@@ -218,9 +218,8 @@ Public Class frmFlash
         Dim SendData() As Byte, ReceiveData() As Byte, ReturnBool As Boolean
         ReDim SendData(0)
         SendData(0) = COM_SELF_FLASH_MODE
-        ' The reply buffer is 10 bytes because COM_SELF_BOOT_SWAP is &HA; only one byte is
-        ' expected and only byte 0 is checked.
-        ReDim ReceiveData(COM_SELF_BOOT_SWAP - 1)
+        ' The reply buffer is 10 bytes; only one byte is expected and only byte 0 is checked.
+        ReDim ReceiveData(9)
 
         ReturnBool = m_Command.SendCommandAndCheckSize(SendData, ReceiveData, 1, 0.2 * 1000, 3)
 
@@ -243,7 +242,7 @@ Public Class frmFlash
 
         SendData(0) = COM_SELF_BLOCK_ERASE
         SendData(1) = BlockNum
-        ReDim ReceiveData2(COM_SELF_BOOT_SWAP - 1)
+        ReDim ReceiveData2(9)
 
         ' Erase is given 10 * 1000, fifty times the 0.2 * 1000 used for short commands.
         ReturnBool = m_Command.SendCommandAndCheckSize(SendData, ReceiveData2, 1, 10 * 1000, 3)
@@ -273,7 +272,7 @@ Public Class frmFlash
     '---- フラッシュメモリROM 書込み ----
     Function WriteBlockRom(ByVal Address As Integer, ByRef Data() As Byte, ByVal Pt As Integer, ByVal Size As Integer) As Boolean
         ' A request is 262 bytes: command, 3 address bytes, 2 size bytes, 256 data bytes.
-        Dim Count As Integer, SendData(261) As Byte, ReceiveData(258) As Byte, ReceiveData2(COM_SELF_BOOT_SWAP - 1) As Byte, ReturnByte As Boolean, TimeOut As Integer, j As Integer
+        Dim Count As Integer, SendData(261) As Byte, ReceiveData(258) As Byte, ReceiveData2(9) As Byte, ReturnByte As Boolean, TimeOut As Integer, j As Integer
         ' Size must be a multiple of 256; otherwise nothing is sent, a message is shown and False
         ' is returned.
         If (Size Mod WRITE_SIZE) = 0 Then
@@ -357,7 +356,7 @@ Public Class frmFlash
     Function SwapBootCluster() As Boolean
         Dim SendData(0) As Byte, ReceiveData2() As Byte, ReturnBool As Boolean, TimeOut As Integer
         SendData(0) = COM_SELF_BOOT_SWAP
-        ReDim ReceiveData2(COM_SELF_BOOT_SWAP - 1)
+        ReDim ReceiveData2(9)
 
         ' Swap is given the same 10 * 1000 as a block erase.
         TimeOut = 10 * 1000
@@ -377,7 +376,7 @@ Public Class frmFlash
     Function EndFlashMode() As Boolean
         Dim SendData(0) As Byte, ReceiveData2() As Byte, ReturnBool As Boolean
         SendData(0) = COM_SELF_USER_MODE
-        ReDim ReceiveData2(COM_SELF_BOOT_SWAP - 1)
+        ReDim ReceiveData2(9)
 
         ReturnBool = m_Command.SendCommandAndCheckSize(SendData, ReceiveData2, 1, 0.2 * 1000, 3)
 
@@ -397,7 +396,7 @@ Public Class frmFlash
         SendData(0) = COM_SELF_RESET
         SendData(1) = &H55
         SendData(2) = &HAA
-        ReDim ReceiveData2(COM_SELF_BOOT_SWAP - 1)
+        ReDim ReceiveData2(9)
 
         ' The reply is returned without being checked for FLASH_ACK.
         ReturnBool = m_Command.SendCommandAndCheckSize(SendData, ReceiveData2, 1, 0.2 * 1000, 3)
@@ -409,7 +408,7 @@ Public Class frmFlash
         Dim SendData(1) As Byte, ReceiveData() As Byte, ReturnBool As Boolean
         SendData(0) = COM_SELF_UPDATE
         SendData(1) = PAR_UPDATE_CHIPID
-        ReDim ReceiveData(COM_SELF_BOOT_SWAP - 1)
+        ReDim ReceiveData(9)
 
         ReturnBool = m_Command.SendCommandAndCheckSize(SendData, ReceiveData, 1, 0.2 * 1000, 3)
 

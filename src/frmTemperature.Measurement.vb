@@ -436,7 +436,7 @@ Partial Public Class frmTemperature
 
         DispStatus(False)
         nudOpenLimit.Value = 240
-        nudShortLimit.Value = 15
+        nudShortLimit.Value = SHORT_ERROR_TH_MAX
     End Sub
 #End Region
 
@@ -458,7 +458,7 @@ Partial Public Class frmTemperature
         Dim TimeSpan As TimeSpan
         TimeSpan = Now - m_TempData.StartDateTime
         ' Total elapsed minutes, e.g. 1 day 2 hours 5 minutes gives (1 * 24 + 2) * 60 + 5 = 1565.
-        lblMinits.Text = ((TimeSpan.Days * COLUMN_SIZE + TimeSpan.Hours) * 60) + TimeSpan.Minutes
+        lblMinits.Text = ((TimeSpan.Days * 24 + TimeSpan.Hours) * 60) + TimeSpan.Minutes
     End Sub
 #End Region
 
@@ -658,7 +658,7 @@ Partial Public Class frmTemperature
 
 #Region "ユーザインターフェース関数"
     Private Sub ChangeWindowSize()
-        Me.Width = dgvTh.AllCellWidth + SHORT_ERROR_TH_MAX
+        Me.Width = dgvTh.AllCellWidth + 15
         ' The form is 162 px taller than the grid.
         Me.Height = dgvTh.AllCellHeight + 9 * 18
     End Sub
