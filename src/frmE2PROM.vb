@@ -4,7 +4,7 @@ Public Class frmE2PROM
     Private m_IsStop As Boolean = False
     Private m_Command As New clsCommand
 
-    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartRead.Click
+    Private Sub btnStartRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartRead.Click
         Dim SendCommand(4) As Byte 'コマンド
         Dim StrAddrST As String    '開始アドレス
         Dim StrAddrED As String    '終わりアドレス

@@ -45,7 +45,7 @@ Public Class frmEpcs
     Private m_IsStop As Boolean = False
     Private m_Command As New clsCommand
 
-    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartRead.Click
+    Private Sub btnStartRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartRead.Click
 
         Dim ReadCompleted As Boolean = False
         Dim StopReadSelect As Boolean = False

@@ -424,7 +424,7 @@ Public Class frmFlash
     ''' <summary>
     ''' Read-back calls SetSelfProgramMode but not SetFlashMode before reading.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartFlashRead.Click
+    Private Sub btnStartFlashRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartFlashRead.Click
         Dim Address As Long, i As Integer, ReadData(255) As Byte
         Dim ProgramAreaEnd As Integer, ChipId As Byte
         Dim StartProgAddress As Long, EndProgAddress As Long, ProgAreaSize As Long

@@ -84,9 +84,9 @@ Public Class frmLedUnit
         Dim r As Integer
         Dim c As Integer
 
-        For r = 0 To COL_QTY
-            For c = 0 To ROW_QTY
-                m_Cell(r, c).BackColor = Drawing.Color.LightGray
+        For c = 0 To COL_QTY
+            For r = 0 To ROW_QTY
+                m_Cell(c, r).BackColor = Drawing.Color.LightGray
             Next
         Next
         For c = 0 To col
@@ -260,13 +260,13 @@ Public Class frmLedUnit
         End If
     End Sub
 
-    Private Sub nudUseRowQty_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudUseRow.ValueChanged
+    Private Sub nudUseRow_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudUseRow.ValueChanged
         If m_Cell(0, 0) Is Nothing = False Then
             Call SelectCell(CInt(nudUseCol.Value), CInt(nudUseRow.Value))
         End If
     End Sub
 
-    Private Sub nudUseColQty_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudUseCol.ValueChanged
+    Private Sub nudUseCol_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudUseCol.ValueChanged
         If m_Cell(0, 0) Is Nothing = False Then
             Call SelectCell(CInt(nudUseCol.Value), CInt(nudUseRow.Value))
         End If

@@ -33,7 +33,7 @@ Public Class frmPdThSetting
         End Try
     End Sub
 
-    Private Sub frmTemperatureSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPdThSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtLogFolder.Text = PdThSetting.GetValue(clsPdThSetting.eKeys.LogFolder)
     End Sub
 End Class

@@ -195,7 +195,7 @@ Public Class frmSPProtocol
         ErrCode = SendAndReceiveData(CI(0), Data, Res)
     End Sub
 
-    Private Sub txtInf_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTxData.KeyDown
+    Private Sub txtTxData_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTxData.KeyDown
         Dim CI() As Byte
         Dim Data() As Byte
         Dim Res() As Byte

@@ -9,7 +9,7 @@ Public Class frmScript
         Dim WordArray As Object
         Dim ScriptArray As Object
         Dim i As Object
-        Dim tmpsuffer() As Byte = Nothing
+        Dim tmpBuffer() As Byte = Nothing
         Dim LoopDone As Object
         Dim ByteNum As Integer
         '
@@ -41,12 +41,12 @@ Public Class frmScript
                             If (WordArray(i) <> vbCr) And WordArray(i) <> "" Then
                                 ' Bytes follow the words in order, so "send 01  FF" fills bytes 0
                                 ' and 1 with 1 and 255.
-                                ReDim Preserve tmpsuffer(ByteNum)
-                                tmpsuffer(ByteNum) = Val("&h" & WordArray(i))
+                                ReDim Preserve tmpBuffer(ByteNum)
+                                tmpBuffer(ByteNum) = Val("&h" & WordArray(i))
                                 ByteNum += 1
                             End If
                         Next
-                        frmBLProtocol.SendAndReceive(tmpsuffer, LoopDone)
+                        frmBLProtocol.SendAndReceive(tmpBuffer, LoopDone)
                     Case "wait"
                         waitMillisec(Val(WordArray(1)))
                 End Select

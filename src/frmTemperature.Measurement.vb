@@ -346,7 +346,7 @@ Partial Public Class frmTemperature
 
 #Region "画面イベント"
 #Region "基本イベント"
-#Region "[観念当速]"
+#Region "[計測]"
     Private Sub btnMeas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeas.Click
 
         ' Both buttons stay disabled while measuring so a second click cannot start an overlapping
@@ -412,7 +412,7 @@ Partial Public Class frmTemperature
     End Sub
 #End Region
 
-#Region "[観念時間]"
+#Region "[温度色]"
     Private Sub btnTempColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTempColor.Click
         frmTemperatureColor.Show()
     End Sub
@@ -476,7 +476,7 @@ Partial Public Class frmTemperature
             Case Is >= nudOpenLimit.Value   'オープン
                 Return clsTempData.OPEN_ERROR
             Case Else
-                Return m_TemperetureTh.TemperatureFromTh(th)
+                Return m_TemperatureTh.TemperatureFromTh(th)
         End Select
     End Function
 

@@ -23,7 +23,7 @@ Partial Public Class frmTemperature
                                         44}, {48, 49, 50, 53, 54, 55, 52}, {56, 57, 58, 61, 62, 63, _
                                         60}, {64, 65, 66, 69, 70, 71, 68}, {72, 73, 74, 77, 78, 79, _
                                         76}, {80, 81, 82, 85, 86, 87, 84}, {88, 89, 90, 93, 94, 95, 92}}
-    Private m_TemperetureTh As New clsTemperatureTh
+    Private m_TemperatureTh As New clsTemperatureTh
 
     ''' <summary>
     ''' Reads the thermistor RAM and lays it on the grid: a column whose m_ThColumns entry is 0
