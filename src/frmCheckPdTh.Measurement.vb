@@ -491,7 +491,7 @@ Partial Public Class frmCheckPdTh
 
             ' Only the low two bits are used. A value of 0 makes CreatePdThData use a 28x28 grid,
             ' and any other value gives 24x24.
-            Return CByte(bytData(0) And (3))
+            Return CByte(bytData(0) And 3)
 
 
         Catch ex As Exception
@@ -519,7 +519,7 @@ Partial Public Class frmCheckPdTh
             ' gives 182\64=2, 45 And 15=13 and 2, which makes "2.13.2".
             strVersion1 = CLng(bytData(0) \ 64) And 3
             strVersion2 = CLng(bytData(0) \ 4) And 15
-            strVersion3 = bytData(0) And (3)
+            strVersion3 = bytData(0) And 3
             Return String.Format("{0}.{1}.{2}", strVersion1, strVersion2, strVersion3)
 
 

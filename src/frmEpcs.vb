@@ -76,8 +76,6 @@ Public Class frmEpcs
                     ReadSize = Memorysize - (daddr - StartAddress)
                     If ReadSize >= READ_BLOCK_SIZE Then
                         ReadSize = READ_BLOCK_SIZE
-                    Else
-                        ReadSize = ReadSize
                     End If
 
                     TempBuff = ReadBytes2(daddr, ReadSize)

@@ -66,12 +66,10 @@ Public Class frmIrisRom
                 GoTo ReadEnd
             End If
 
-            ReadSize = DataCount - (i - 0)
+            ReadSize = DataCount - i
 
             If ReadSize >= READ_BLOCK_SIZE Then
                 ReadSize = READ_BLOCK_SIZE
-            Else
-                ReadSize = ReadSize
             End If
 
             'Read
@@ -89,8 +87,8 @@ Public Class frmIrisRom
 
             If m_Command.SendCommandAndCheckSize(ReadCmd, ReadData, ReadSize, READ_WAIT_TIME, 3) = True Then
                 For j = 0 To ReadSize - 1
-                    If (i - 0) + j < DataCount Then
-                        ReadAllData((i - 0) + j) = ReadData(j)
+                    If i + j < DataCount Then
+                        ReadAllData(i + j) = ReadData(j)
                     End If
                 Next
             Else
@@ -98,7 +96,7 @@ Public Class frmIrisRom
                 GoTo ReadEnd
             End If
 
-            pgbIris.Value = CInt(((i - 0) / DataCount) * 100)
+            pgbIris.Value = CInt((i / DataCount) * 100)
         Next
 
         ' The save dialog appears only after the whole ROM has been read. A stop or a failed block
@@ -176,9 +174,7 @@ ReadEnd:
                 ' at 0, 256, 512 and 768, and the last one holds 232 bytes.
                 WriteSize = FirmData.Length - i
 
-                If WriteSize < WRITE_BLOCK_SIZE Then
-                    WriteSize = WriteSize
-                Else
+                If WriteSize >= WRITE_BLOCK_SIZE Then
                     WriteSize = WRITE_BLOCK_SIZE
                 End If
 
@@ -199,7 +195,7 @@ ReadEnd:
                         WriteDate(j) = FirmData(i + j)
 
                     Else
-                        WriteDate(j) = (&HFF And &HFF)
+                        WriteDate(j) = &HFF
                     End If
                 Next
 

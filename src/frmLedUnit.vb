@@ -29,7 +29,7 @@ Public Class frmLedUnit
     ''' Zero-based by board, while m_Cell keeps index 0 for headers, so board (c, r) is
     ''' m_Correction(c-1, r-1, color).
     ''' </summary>
-    Private m_Correction(-1 + COL_QTY, -1 + ROW_QTY, -1 + COLOR_QTY) As Byte
+    Private m_Correction(COL_QTY - 1, ROW_QTY - 1, COLOR_QTY - 1) As Byte
     ''' <summary>
     ''' SelectCell first repaints the previous cell, so this must start at a data cell.
     ''' </summary>

@@ -30,7 +30,7 @@ Public Class frmScript
                     ' Leaves both the line loop and the repeat loop, then controls are re-enabled.
                     Exit Do
                 End If
-                WordArray = (CStr(Script)).Split()
+                WordArray = Script.Split()
                 Select Case WordArray(0)
                     Case "send"
                         '送信データをバイト列に格納(

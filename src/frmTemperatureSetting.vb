@@ -75,7 +75,7 @@ Public Class frmTemperatureSetting
 
     Private Function GetRegkey(ByVal section As String) As RegistryKey
         Dim regkey As RegistryKey
-        Dim key As Object
+        Dim key As String
         ' The path comes from the assembly's company and product names; changing either makes
         ' earlier saved settings unreachable.
         key = "Software\" &
@@ -84,7 +84,7 @@ Public Class frmTemperatureSetting
                 "\" & section
         ' CreateSubKey opens the key or creates it, so even the first read leaves an empty section
         ' in HKCU.
-        regkey = Registry.CurrentUser.CreateSubKey(CStr(key))
+        regkey = Registry.CurrentUser.CreateSubKey(key)
         GetRegkey = regkey
     End Function
 End Class
